@@ -3,13 +3,13 @@ Module Module1
    Const SQL_SUCCESS = 0
    Const SQL_FETCH_NEXT = 1
    Private Declare Function SQLDataSources Lib "ODBC32.DLL" ( _
-      ByVal henv As Int32, ByVal fDirection As Int16, _
+      ByVal henv As IntPtr, ByVal fDirection As Int16, _
       ByVal szDSN As String, ByVal cbDSNMax As Int16, _
       ByRef pcbDSN As Int16, ByVal szDescription As String, _
       ByVal cbDescriptionMax As Int16, ByRef pcbDescription As Int16) _
       As Int16
    Private Declare Function SQLAllocEnv Lib "ODBC32.DLL" _
-      (ByRef env As Int32) As Int16
+      (ByRef env As IntPtr) As Int16
 
 
    ''' <summary>
@@ -23,7 +23,7 @@ Module Module1
       Dim pwDSNDesc As Int16
       Dim DSN As String
       Dim ReturnCode As Int16
-      Dim Env As Int32
+      Dim Env As IntPtr
 
       ' Allocate the environment handle.
       If SQLAllocEnv(Env) <> -1 Then
