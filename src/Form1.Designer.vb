@@ -140,7 +140,7 @@ Partial Class Form1
         'Label_AT
         '
         Me.Label_AT.AutoSize = True
-        Me.Label_AT.Location = New System.Drawing.Point(275, 41)
+        Me.Label_AT.Location = New System.Drawing.Point(270, 41)
         Me.Label_AT.Name = "Label_AT"
         Me.Label_AT.Size = New System.Drawing.Size(48, 13)
         Me.Label_AT.TabIndex = 7
@@ -149,14 +149,14 @@ Partial Class Form1
         'Lbl_AT
         '
         Me.Lbl_AT.AutoSize = False
-        Me.Lbl_AT.Location = New System.Drawing.Point(325, 41)
+        Me.Lbl_AT.Location = New System.Drawing.Point(320, 41)
         Me.Lbl_AT.Name = "Lbl_AT"
         Me.Lbl_AT.Size = New System.Drawing.Size(40, 13)
         Me.Lbl_AT.TabIndex = 8
         '
         'Btn_HelpAT
         '
-        Me.Btn_HelpAT.Location = New System.Drawing.Point(367, 36)
+        Me.Btn_HelpAT.Location = New System.Drawing.Point(362, 36)
         Me.Btn_HelpAT.Name = "Btn_HelpAT"
         Me.Btn_HelpAT.Size = New System.Drawing.Size(25, 23)
         Me.Btn_HelpAT.TabIndex = 9
@@ -318,7 +318,7 @@ Partial Class Form1
         'Label_SQLT
         '
         Me.Label_SQLT.AutoSize = True
-        Me.Label_SQLT.Location = New System.Drawing.Point(275, 209)
+        Me.Label_SQLT.Location = New System.Drawing.Point(270, 209)
         Me.Label_SQLT.Name = "Label_SQLT"
         Me.Label_SQLT.Size = New System.Drawing.Size(48, 13)
         Me.Label_SQLT.TabIndex = 26
@@ -327,14 +327,14 @@ Partial Class Form1
         'Lbl_SQLT
         '
         Me.Lbl_SQLT.AutoSize = False
-        Me.Lbl_SQLT.Location = New System.Drawing.Point(325, 209)
+        Me.Lbl_SQLT.Location = New System.Drawing.Point(320, 209)
         Me.Lbl_SQLT.Name = "Lbl_SQLT"
         Me.Lbl_SQLT.Size = New System.Drawing.Size(40, 13)
         Me.Lbl_SQLT.TabIndex = 27
         '
         'Btn_HelpSQLT
         '
-        Me.Btn_HelpSQLT.Location = New System.Drawing.Point(367, 204)
+        Me.Btn_HelpSQLT.Location = New System.Drawing.Point(362, 204)
         Me.Btn_HelpSQLT.Name = "Btn_HelpSQLT"
         Me.Btn_HelpSQLT.Size = New System.Drawing.Size(25, 23)
         Me.Btn_HelpSQLT.TabIndex = 28
@@ -346,7 +346,7 @@ Partial Class Form1
         'Label_ODBC
         '
         Me.Label_ODBC.AutoSize = True
-        Me.Label_ODBC.Location = New System.Drawing.Point(400, 209)
+        Me.Label_ODBC.Location = New System.Drawing.Point(390, 209)
         Me.Label_ODBC.Name = "Label_ODBC"
         Me.Label_ODBC.Size = New System.Drawing.Size(48, 13)
         Me.Label_ODBC.TabIndex = 29
@@ -355,14 +355,14 @@ Partial Class Form1
         'Lbl_ODBC
         '
         Me.Lbl_ODBC.AutoSize = False
-        Me.Lbl_ODBC.Location = New System.Drawing.Point(450, 209)
+        Me.Lbl_ODBC.Location = New System.Drawing.Point(440, 209)
         Me.Lbl_ODBC.Name = "Lbl_ODBC"
         Me.Lbl_ODBC.Size = New System.Drawing.Size(40, 13)
         Me.Lbl_ODBC.TabIndex = 30
         '
         'Btn_HelpODBC
         '
-        Me.Btn_HelpODBC.Location = New System.Drawing.Point(492, 204)
+        Me.Btn_HelpODBC.Location = New System.Drawing.Point(482, 204)
         Me.Btn_HelpODBC.Name = "Btn_HelpODBC"
         Me.Btn_HelpODBC.Size = New System.Drawing.Size(25, 23)
         Me.Btn_HelpODBC.TabIndex = 31
@@ -480,7 +480,7 @@ Partial Class Form1
         'Label_SNLT
         '
         Me.Label_SNLT.AutoSize = True
-        Me.Label_SNLT.Location = New System.Drawing.Point(275, 329)
+        Me.Label_SNLT.Location = New System.Drawing.Point(270, 329)
         Me.Label_SNLT.Name = "Label_SNLT"
         Me.Label_SNLT.Size = New System.Drawing.Size(48, 13)
         Me.Label_SNLT.TabIndex = 43
@@ -489,14 +489,14 @@ Partial Class Form1
         'Lbl_SNLT
         '
         Me.Lbl_SNLT.AutoSize = False
-        Me.Lbl_SNLT.Location = New System.Drawing.Point(325, 329)
+        Me.Lbl_SNLT.Location = New System.Drawing.Point(320, 329)
         Me.Lbl_SNLT.Name = "Lbl_SNLT"
         Me.Lbl_SNLT.Size = New System.Drawing.Size(40, 13)
         Me.Lbl_SNLT.TabIndex = 44
         '
         'Btn_HelpSNLT
         '
-        Me.Btn_HelpSNLT.Location = New System.Drawing.Point(367, 324)
+        Me.Btn_HelpSNLT.Location = New System.Drawing.Point(362, 324)
         Me.Btn_HelpSNLT.Name = "Btn_HelpSNLT"
         Me.Btn_HelpSNLT.Size = New System.Drawing.Size(25, 23)
         Me.Btn_HelpSNLT.TabIndex = 45

@@ -4,18 +4,19 @@
 Public Class Jobs
 
     <Fact>
-    Sub Start_FillsTheFieldsFromMySettingsAndKeepsWhatIsTyped()
-        Dim Form = NewForm1()
+    Sub Start_FillsTheFieldsFromMySettingsAndKeepsThemOnExit()
         Dim Settings = WindowsApplication1.My.MySettings.Default
-        Assert.Equal({Settings.Archive, Settings.APort, Settings.SQL, Settings.SQLport, Settings.InstanceSelect, Settings.SNL, Settings.SNLport, Settings.SNLhelpPort},
-                     {Form.TB_Archive.Text, Form.TB_APort.Text, Form.TB_SQL.Text, Form.TB_SQLport.Text, Form.TB_Instance.Text, Form.TB_SNL.Text, Form.TB_SNLport.Text, Form.TB_SNLhelpPort.Text})
-        Assert.Equal({Settings.ODBCselect, Settings.DefaultSelect, Settings.DynDaemon},
-                     {Form.CB_ODBC.Checked, Form.CB_Default.Checked, Form.CB_DynDaemon.Checked})
+        Settings.Reload()
+        Dim Form = NewForm1()
+        Assert.Equal({"3030", "1433", "25734", "25735"}, {Form.TB_APort.Text, Form.TB_SQLport.Text, Form.TB_SNLport.Text, Form.TB_SNLhelpPort.Text})
 
         Form.TB_Archive.Text = "typed"
-        Form.CB_Archive.Checked = True
-        Assert.Equal("typed", Settings.Archive)
-        Assert.True(Settings.aSelect)
+        Form.CB_DynDaemon.Checked = True
+        Form.Close()
+        Dim Saved = Settings.PropertyValues
+        Assert.Equal({"typed", "True", "3030", "1433", "25734", "25735"},
+                     {Saved("Archive").SerializedValue, Saved("DynDaemon").SerializedValue, Saved("APort").SerializedValue,
+                      Saved("SQLport").SerializedValue, Saved("SNLport").SerializedValue, Saved("SNLhelpPort").SerializedValue})
         Assert.True(WindowsApplication1.My.MyProject.Application.SaveMySettingsOnExit)
     End Sub
 
