@@ -82,16 +82,6 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Under Mono, the save on exit writes a setting still at its default as empty, so the ports
-    ''' would come back empty at the next start. Setting each value again makes it saved as it is.
-    ''' </summary>
-    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        For Each Value As Configuration.SettingsPropertyValue In My.Settings.PropertyValues
-            Value.PropertyValue = Value.PropertyValue
-        Next
-    End Sub
-
-    ''' <summary>
     ''' While the text of Box matches Pattern, asks for a correction in Form3 and puts it back in
     ''' Box. False when Form3 is closed with bad text, which stops the run.
     ''' </summary>

@@ -13,6 +13,10 @@ Public Class Jobs
         Form.TB_Archive.Text = "typed"
         Form.CB_DynDaemon.Checked = True
         Form.Close()
+        Dim NotWritten As System.Configuration.SettingsSavingEventHandler = Sub(sender, e) e.Cancel = True
+        AddHandler Settings.SettingsSaving, NotWritten
+        Settings.Save()
+        RemoveHandler Settings.SettingsSaving, NotWritten
         Dim Saved = Settings.PropertyValues
         Assert.Equal({"typed", "True", "3030", "1433", "25734", "25735"},
                      {Saved("Archive").SerializedValue, Saved("DynDaemon").SerializedValue, Saved("APort").SerializedValue,
