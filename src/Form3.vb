@@ -21,7 +21,7 @@ Public Class Form3
     ''' <summary>
     ''' Also runs after OK. Closing with still-matching text clears ExInput.
     ''' </summary>
-    Private Sub Form1_Close(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Form3_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         If Regex.IsMatch(TextBox1.Text, Form1.IllegalChar) Then
             Form1.ExInput = ""
