@@ -1,7 +1,7 @@
 ''' <summary>
-''' One test a job, through Form1 as the user drives it, then the branches the jobs rest on.
+''' The checks, the advice and the input dialog, through Form1 as the user drives them, then the branches they rest on.
 ''' </summary>
-Public Class Jobs
+Public Class CheckTool
 
     <Fact>
     Sub Start_FillsTheFieldsFromMySettingsAndKeepsThemOnExit()
